@@ -47,16 +47,6 @@ Partial Public Class MainWindow
     Friend WithEvents BgrndRidgeRct5 As System.Windows.Shapes.Rectangle
     Friend WithEvents SpeedGroup As System.Windows.Controls.Viewbox
     Friend WithEvents SpeedGroupBckgrnd As System.Windows.Shapes.Rectangle
-    ''' <summary>
-    ''' If the markup sets this slider's Value, ValueChanged can be raised while the window is still
-    ''' being built. At that point fields declared further down may still be Nothing.
-    ''' </summary>
-    Friend WithEvents SpeedSlider As System.Windows.Controls.Slider
-    ''' <summary>
-    ''' A Viewbox scales its single child to fit the space it is given. Lengths inside it, including
-    ''' any transform centres, stay in the child's own units whatever the window size.
-    ''' </summary>
-    Friend WithEvents Humanoid As System.Windows.Controls.Viewbox
     Friend WithEvents HumanoidCanvas As System.Windows.Controls.Canvas
     Friend WithEvents Neck As System.Windows.Controls.Viewbox
     ''' <summary>
@@ -89,7 +79,6 @@ Partial Public Class MainWindow
     Friend WithEvents EyeSock As System.Windows.Shapes.Path
     Friend WithEvents EyeBall As System.Windows.Shapes.Path
     Friend WithEvents EyeBallShine As System.Windows.Shapes.Path
-    Friend WithEvents LeftArm As System.Windows.Controls.Viewbox
     Friend WithEvents LeftBicep As System.Windows.Controls.Viewbox
     Friend WithEvents LeftBicepMain As System.Windows.Shapes.Path
     Friend WithEvents LeftBicep2 As System.Windows.Shapes.Path
@@ -208,7 +197,6 @@ Partial Public Class MainWindow
     Friend WithEvents LeftFrFinger4B As System.Windows.Shapes.Path
     Friend WithEvents LftFrFngr4BShine As System.Windows.Shapes.Path
     Friend WithEvents LeftPalmShadow2 As System.Windows.Shapes.Path
-    Friend WithEvents LeftLeg As System.Windows.Controls.Viewbox
     Friend WithEvents LeftLegcanvas As System.Windows.Controls.Canvas
     Friend WithEvents LeftThigh As System.Windows.Controls.Viewbox
     Friend WithEvents LeftThighMain As System.Windows.Shapes.Path
@@ -231,7 +219,6 @@ Partial Public Class MainWindow
     Friend WithEvents LTJointPnt3 As System.Windows.Shapes.Path
     Friend WithEvents LTJointPnt4 As System.Windows.Shapes.Path
     Friend WithEvents LTJointPnt5 As System.Windows.Shapes.Path
-    Friend WithEvents LeftFrLegFoot As System.Windows.Controls.Viewbox
     Friend WithEvents LftFrLegFtCnvs As System.Windows.Controls.Canvas
     Friend WithEvents LeftForeLeg As System.Windows.Controls.Viewbox
     Friend WithEvents LeftFrLegMain As System.Windows.Shapes.Path
@@ -258,7 +245,6 @@ Partial Public Class MainWindow
     Friend WithEvents LLJointPnt3 As System.Windows.Shapes.Path
     Friend WithEvents LLJointPnt4 As System.Windows.Shapes.Path
     Friend WithEvents LLJointPnt5 As System.Windows.Shapes.Path
-    Friend WithEvents LeftFoot As System.Windows.Controls.Viewbox
     Friend WithEvents LeftFoot1 As System.Windows.Shapes.Path
     Friend WithEvents LeftFoot1Shine As System.Windows.Shapes.Path
     Friend WithEvents LeftFoot2 As System.Windows.Shapes.Path
@@ -319,7 +305,6 @@ Partial Public Class MainWindow
     Friend WithEvents StomLine6W As System.Windows.Shapes.Path
     Friend WithEvents BackShadow1 As System.Windows.Shapes.Path
     Friend WithEvents BackShadow2 As System.Windows.Shapes.Path
-    Friend WithEvents RightLeg As System.Windows.Controls.Viewbox
     Friend WithEvents RightLegCanvas As System.Windows.Controls.Canvas
     Friend WithEvents RightThigh As System.Windows.Controls.Viewbox
     Friend WithEvents RightThighMain As System.Windows.Shapes.Path
@@ -342,7 +327,6 @@ Partial Public Class MainWindow
     Friend WithEvents RTJointPnt3 As System.Windows.Shapes.Path
     Friend WithEvents RTJointPnt4 As System.Windows.Shapes.Path
     Friend WithEvents RTJointPnt5 As System.Windows.Shapes.Path
-    Friend WithEvents RghtFrLegFoot As System.Windows.Controls.Viewbox
     Friend WithEvents RhtFrLegFtCnvs As System.Windows.Controls.Canvas
     Friend WithEvents RightForeLeg As System.Windows.Controls.Viewbox
     Friend WithEvents RhtFreLegMain As System.Windows.Shapes.Path
@@ -369,7 +353,6 @@ Partial Public Class MainWindow
     Friend WithEvents RLJointPnt3 As System.Windows.Shapes.Path
     Friend WithEvents RLJointPnt4 As System.Windows.Shapes.Path
     Friend WithEvents RLJointPnt5 As System.Windows.Shapes.Path
-    Friend WithEvents RightFoot As System.Windows.Controls.Viewbox
     Friend WithEvents RightFoot1 As System.Windows.Shapes.Path
     Friend WithEvents RightFoot1Shine As System.Windows.Shapes.Path
     Friend WithEvents RightFoot2 As System.Windows.Shapes.Path
@@ -392,7 +375,6 @@ Partial Public Class MainWindow
     Friend WithEvents RFJointPnt5 As System.Windows.Shapes.Path
     Friend WithEvents FootThing1 As System.Windows.Shapes.Path
     Friend WithEvents FootThing2 As System.Windows.Shapes.Path
-    Friend WithEvents RightArm As System.Windows.Controls.Viewbox
     Friend WithEvents RightBicep As System.Windows.Controls.Viewbox
     Friend WithEvents BiceMain As System.Windows.Shapes.Path
     Friend WithEvents Bicep2 As System.Windows.Shapes.Path
@@ -509,11 +491,6 @@ Partial Public Class MainWindow
     Friend WithEvents TM_Surface2 As System.Windows.Shapes.Path
     Friend WithEvents TM_Circle1 As System.Windows.Shapes.Ellipse
     Friend WithEvents TM_Circle2 As System.Windows.Shapes.Path
-    ''' <summary>
-    ''' This is the element that TreadmillerTr is meant for. Both are separate from Treadmill above,
-    ''' which has no transform field of its own.
-    ''' </summary>
-    Friend WithEvents Treadmiller As System.Windows.Controls.Viewbox
     Friend WithEvents T1 As System.Windows.Shapes.Rectangle
     Friend WithEvents T2 As System.Windows.Shapes.Rectangle
     Friend WithEvents TM_Circle3 As System.Windows.Shapes.Ellipse
