@@ -2,7 +2,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Each rate, times its phase's hip travel, must carry a joint from one key angle to the next in
-''' the direction (+= or -=) in which MainWindow.2.xaml.vb applies it.
+''' the direction (+= or -=) in which MainWindow.Walking.xaml.vb applies it.
 ''' </summary>
 Public Class MovementCalculationsTests
 
