@@ -253,18 +253,14 @@ Partial Public Class MainWindow
 
     End Sub
     Private Sub ShiftHumanoidDown()
-        Dim CurrYPos As Double = Canvas.GetTop(Humanoid)
         ' Moves down (Canvas.Top grows) by 0.83375 px per Speed unit.
-        Dim NewYPos As Double = 0.8337500000000001 * Speed
-        Canvas.SetTop(Humanoid, CurrYPos + NewYPos)
+        Canvas.SetTop(Humanoid, Canvas.GetTop(Humanoid) + 0.8337500000000001 * Speed)
 
     End Sub
 
     Private Sub ShiftHumanoidUp()
-        Dim CurrYPos As Double = Canvas.GetTop(Humanoid)
         ' Moves up by 0.4002 px per Speed unit.
-        Dim NewYPos As Double = 0.40020000000000006 * Speed
-        Canvas.SetTop(Humanoid, CurrYPos - NewYPos)
+        Canvas.SetTop(Humanoid, Canvas.GetTop(Humanoid) - 0.40020000000000006 * Speed)
 
     End Sub
 
