@@ -301,8 +301,8 @@ Partial Public Class MainWindow
             If FocusOnRightLeg = True Then
                 If MoveRightLegUp = True Then
                     If RightLegTr.Angle <= -30 And RightLegTr.Angle > -34 Then
-                        RightArmTr.Angle += 0.6578947368421053 * Speed
-                        LeftArmTr.Angle -= 0.6578947368421053 * Speed
+                        RightArmTr.Angle += ARM_SHIFT_2 * 0.5 * Speed
+                        LeftArmTr.Angle -= ARM_SHIFT_2 * 0.5 * Speed
                     End If
                 Else
                     If RightLegTr.Angle < -24 Then
@@ -318,8 +318,8 @@ Partial Public Class MainWindow
             Else
                 If MoveLeftLegUp = True Then
                     If LeftLegTr.Angle <= -30 And LeftLegTr.Angle > -34 Then
-                        RightArmTr.Angle -= 0.6578947368421053 * Speed
-                        LeftArmTr.Angle += 0.6578947368421053 * Speed
+                        RightArmTr.Angle -= ARM_SHIFT_2 * 0.5 * Speed
+                        LeftArmTr.Angle += ARM_SHIFT_2 * 0.5 * Speed
                     End If
                 Else
                     If LeftLegTr.Angle < -24 Then
