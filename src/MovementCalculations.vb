@@ -28,7 +28,7 @@ Module MovementCalculations
     ''' angles would make it zero.
     ''' </summary>
     Public PhaseShift2 As Double = Math.Abs(RhtLegAngles(1) - RhtLegAngles(0))
-    Public RhtForeLegShift2 As Decimal = Math.Abs(RhtForeLegAngles(1) - RhtForeLegAngles(0)) / PhaseShift2
+    Public RhtForeLegShift2 As Double = Math.Abs(RhtForeLegAngles(1) - RhtForeLegAngles(0)) / PhaseShift2
     Public RhtFootShift2 As Double = Math.Abs(RhtFootAngles(1) - RhtFootAngles(0)) / PhaseShift2
     ''' <summary>
     ''' Without Math.Abs the turning direction is kept: (2 - 0) / 4 = 0.5.
